@@ -250,7 +250,7 @@ Public Class MainForm
 
             vr = "1"
             SaveScopeConfig(cfgFileData, r_blur_levelO, vr, r_blur_levelO.FindString, vbCrLf)
-            SaveScopeConfig(cfgFileData, r_game_mblur_scaleO, vr, r_game_mblur_scaleO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_game_mblur_scaleO, r_game_mblur_scaleO.DefaultStore, r_game_mblur_scaleO.FindString, vbCrLf)
 
         ElseIf rbbluroff.Checked Then
 
