@@ -81,8 +81,8 @@ Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' Values are read only when user.cfg was found. Otherwise every control stays blank and Save
-    ''' reports the file as not found.
+    ''' Values are read only when user.cfg was found. Otherwise every control stays blank and Output
+    ''' and Save report the file as not found.
     ''' </summary>
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         parentPath = ReturnOnePath(FileName, sDir)
@@ -231,6 +231,10 @@ Public Class MainForm
     ''' Where neither button of a pair is checked, that setting is left as it is in the file.
     ''' </summary>
     Private Sub btnOutput_Click(sender As Object, e As EventArgs) Handles btnOutput.Click
+        If FilePath = "" Then
+            MsgBox(FileName + " not found.")
+            Exit Sub
+        End If
         SaveScopeTB(cfgFileData, r_base_fovO, tbr_base_fov, r_base_fovO.FindString, vbCrLf)
 
         Dim vr As String = ""

@@ -109,10 +109,11 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub WithoutUserCfgControlsStayBlankAndSaveWritesNothing()
+    Public Sub WithoutUserCfgControlsStayBlankAndOutputAndSaveReportIt()
         Dim f = Open(withSample:=False)
         Assert.Equal("", f.tbr_base_fov.Text)
         Assert.False(f.rbr_fullscreenon.Checked Or f.rbr_fullscreenoff.Checked)
+        Assert.Equal("user.cfg not found.", MessageFrom(AddressOf f.btnOutput.PerformClick))
         f.tbOutput.Text = "r_base_fov 90"
         Assert.Equal("user.cfg not found.", MessageFrom(AddressOf f.btnSave.PerformClick))
         Assert.Empty(Directory.GetFileSystemEntries(Home))
