@@ -31,8 +31,11 @@ Public Class MainFormTests
                                    Next
                                End Sub
         timer.Start()
-        click()
-        timer.Stop()
+        Try
+            click()
+        Finally
+            timer.Stop()
+        End Try
         Return text
     End Function
 
