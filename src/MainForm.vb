@@ -237,30 +237,25 @@ Public Class MainForm
         End If
         SaveScopeTB(cfgFileData, r_base_fovO, tbr_base_fov, r_base_fovO.FindString, vbCrLf)
 
-        Dim vr As String = ""
         If rbr_fullscreenon.Checked Then
 
-            vr = r_fullscreenO.DefaultStore
-            SaveScopeConfig(cfgFileData, r_fullscreenO, vr, r_fullscreenO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_fullscreenO, r_fullscreenO.DefaultStore, r_fullscreenO.FindString, vbCrLf)
 
         ElseIf rbr_fullscreenoff.Checked Then
 
-            vr = r_fullscreenO.LowStore
-            SaveScopeConfig(cfgFileData, r_fullscreenO, vr, r_fullscreenO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_fullscreenO, r_fullscreenO.LowStore, r_fullscreenO.FindString, vbCrLf)
 
         End If
 
         If rbblurdefault.Checked Then
 
-            vr = "1"
-            SaveScopeConfig(cfgFileData, r_blur_levelO, vr, r_blur_levelO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_blur_levelO, r_blur_levelO.DefaultStore, r_blur_levelO.FindString, vbCrLf)
             SaveScopeConfig(cfgFileData, r_game_mblur_scaleO, r_game_mblur_scaleO.DefaultStore, r_game_mblur_scaleO.FindString, vbCrLf)
 
         ElseIf rbbluroff.Checked Then
 
-            vr = "0"
-            SaveScopeConfig(cfgFileData, r_blur_levelO, vr, r_blur_levelO.FindString, vbCrLf)
-            SaveScopeConfig(cfgFileData, r_game_mblur_scaleO, vr, r_game_mblur_scaleO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_blur_levelO, r_blur_levelO.LowStore, r_blur_levelO.FindString, vbCrLf)
+            SaveScopeConfig(cfgFileData, r_game_mblur_scaleO, r_game_mblur_scaleO.LowStore, r_game_mblur_scaleO.FindString, vbCrLf)
 
         End If
 
