@@ -31,7 +31,7 @@ Partial Class MainForm
         Me.tbmv = New System.Windows.Forms.TextBox()
         Me.lblmv = New System.Windows.Forms.Label()
         Me.tbev = New System.Windows.Forms.TextBox()
-        Me.lvlev = New System.Windows.Forms.Label()
+        Me.lblev = New System.Windows.Forms.Label()
         Me.tbdv = New System.Windows.Forms.TextBox()
         Me.lbldv = New System.Windows.Forms.Label()
         Me.Panel6 = New System.Windows.Forms.Panel()
@@ -118,7 +118,7 @@ Partial Class MainForm
         Me.gbvc.Controls.Add(Me.tbmv)
         Me.gbvc.Controls.Add(Me.lblmv)
         Me.gbvc.Controls.Add(Me.tbev)
-        Me.gbvc.Controls.Add(Me.lvlev)
+        Me.gbvc.Controls.Add(Me.lblev)
         Me.gbvc.Controls.Add(Me.tbdv)
         Me.gbvc.Controls.Add(Me.lbldv)
         Me.gbvc.Location = New System.Drawing.Point(41, 201)
@@ -167,14 +167,14 @@ Partial Class MainForm
         Me.tbev.Size = New System.Drawing.Size(54, 20)
         Me.tbev.TabIndex = 52
         '
-        'lvlev
+        'lblev
         '
-        Me.lvlev.AutoSize = True
-        Me.lvlev.Location = New System.Drawing.Point(21, 43)
-        Me.lvlev.Name = "lvlev"
-        Me.lvlev.Size = New System.Drawing.Size(78, 13)
-        Me.lvlev.TabIndex = 51
-        Me.lvlev.Text = "Effects Volume"
+        Me.lblev.AutoSize = True
+        Me.lblev.Location = New System.Drawing.Point(21, 43)
+        Me.lblev.Name = "lblev"
+        Me.lblev.Size = New System.Drawing.Size(78, 13)
+        Me.lblev.TabIndex = 51
+        Me.lblev.Text = "Effects Volume"
         '
         'tbdv
         '
@@ -585,7 +585,7 @@ Partial Class MainForm
     Friend WithEvents tbmv As TextBox
     Friend WithEvents lblmv As Label
     Friend WithEvents tbev As TextBox
-    Friend WithEvents lvlev As Label
+    Friend WithEvents lblev As Label
     Friend WithEvents tbdv As TextBox
     Friend WithEvents lbldv As Label
     Friend WithEvents PictureBox2 As PictureBox
